@@ -1,0 +1,45 @@
+Imports System.ComponentModel
+
+Namespace Licensing
+Partial Friend Class LicenseHelper
+    Inherits LicenseProvider
+
+    Shared Sub New()
+        ' As the shared constructor, this runs once before the class is first used, and calls the
+        ' assembly setup before any field is assigned.
+        App.Crypto.AssemblyHelper.Initialize()
+        SharedSlotA = New Object()
+        SharedSlotB = New Object()
+        CachedSlotC = New SortedList()
+        CachedSlotE = New SortedList()
+        FlagF = False
+        FlagG = False
+        SharedSlotH = New Byte() {}
+        ' 32-byte key (placeholder)
+        SharedSlotO = New Byte(31) {}
+        ' 16-byte initialization vector (placeholder)
+        SharedSlotP = New Byte(15) {}
+        SharedSlotQ = ""
+        ' Unlike the surrounding text slots, this one starts as Nothing rather than an empty
+        ' string.
+        CachedSlotR = Nothing
+        SharedSlotS = ""
+        SharedSlotT = ""
+        CachedSlotU = ""
+        FlagV = False
+        CachedSlotW = ""
+        FlagX = False
+        CachedSlotY = ""
+        FlagZ = False
+        CachedSlotEa = ""
+        FlagEb = False
+        CachedSlotEc = ""
+        FlagEd = False
+        CachedSlotEe = ""
+        FlagEf = False
+        CachedSlotEg = ""
+        FlagEh = False
+    End Sub
+
+End Class
+End Namespace
