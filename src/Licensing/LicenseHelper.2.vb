@@ -41,5 +41,13 @@ Partial Friend Class LicenseHelper
         FlagEh = False
     End Sub
 
+    ' No key exists (the key and IV slots are placeholders), so no licence is granted.
+    Public Overrides Function GetLicense(ByVal context As LicenseContext, ByVal type As Type, ByVal instance As Object, ByVal allowExceptions As Boolean) As License
+        If allowExceptions Then
+            Throw New LicenseException(type)
+        End If
+        Return Nothing
+    End Function
+
 End Class
 End Namespace

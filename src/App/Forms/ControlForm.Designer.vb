@@ -22,7 +22,7 @@ Partial Class ControlForm
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents MenuBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DataSet1 As Global.FuelLogDataSet
+    Friend WithEvents DataSet1 As Global.App.Forms.CarfuelDataSet1
     Friend WithEvents Sheet1_TableBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Sheet1_TableBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
@@ -53,7 +53,7 @@ Partial Class ControlForm
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents DataSet2 As Global.MetricsDataSet
+    Friend WithEvents DataSet2 As Global.App.Forms.CarfuelDataSet1
     Friend WithEvents Sheet1_TableBindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents Sheet1_TableTableAdapter1 As Global.FuelLog.Data.FuelLogTableAdapter
     Friend WithEvents RecordNumberDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -76,8 +76,8 @@ Partial Class ControlForm
     Friend WithEvents Sheet1_SAETableAdapter As Global.FuelLog.Data.FuelLogTableAdapter
     Friend WithEvents TableAdapterManager As Global.FuelLog.Data.LogTableAdapterManager
     Friend WithEvents Sheet2_METBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents Sheet2_METTableAdapter As Global.FuelLog.Data2.FillupsTableAdapter
-    Friend WithEvents TableAdapterManager1 As Global.FuelLog.Data2.MetricsTableAdapterManager
+    Friend WithEvents Sheet2_METTableAdapter As Global.FuelLog.Data.FuelLogTableAdapter
+    Friend WithEvents TableAdapterManager1 As Global.FuelLog.Data.LogTableAdapterManager
     Friend WithEvents HelpDocumentationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WebSiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
