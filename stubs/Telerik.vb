@@ -2,6 +2,7 @@
 ' log names, each handing on to its Windows Forms counterpart. Theming is a renderer and is not
 ' rebuilt: applying a theme only records its name in ThemeResolutionService.ApplicationThemeName.
 Imports System.ComponentModel
+Imports System.Data
 Imports System.Windows.Forms
 
 Namespace Telerik.WinControls.UI
@@ -17,8 +18,26 @@ Namespace Telerik.WinControls.UI
         Inherits TabPage
     End Class
 
+    ''' <summary>Rows are added with the navigator's Add new: Mono's DataGridView backs its own
+    ''' new-row line with a pending AddNew that hides the rows a later Fill brings. Mono's
+    ''' BindingSource.AddNew leaves the position where it was, so the grid moves it to the new row.</summary>
     Public Class RadGridView
         Inherits DataGridView
+
+        Public Sub New()
+            AllowUserToAddRows = False
+        End Sub
+
+        Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            Dim source = TryCast(DataSource, BindingSource)
+            If source IsNot Nothing Then AddHandler source.ListChanged, AddressOf SourceListChanged
+        End Sub
+
+        Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
+            Dim source = CType(sender, BindingSource)
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso CType(source(e.NewIndex), DataRowView).IsNew Then source.Position = e.NewIndex
+        End Sub
     End Class
 End Namespace
 

@@ -4,10 +4,19 @@ Partial Class ControlForm
     Inherits Telerik.WinControls.UI.RadForm
 
     Public Sub New()
+        MyBase.New()
+        InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso _components IsNot Nothing Then
+                _components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
     End Sub
 
     'Required by the Windows Form Designer
@@ -18,6 +27,159 @@ Partial Class ControlForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me.RadPageView1 = New Telerik.WinControls.UI.RadPageView()
+        Me.RadPageViewPage1 = New Telerik.WinControls.UI.RadPageViewPage()
+        Me.RadGridView1 = New Telerik.WinControls.UI.RadGridView()
+        Me.Sheet1_SAEBindingSource = New System.Windows.Forms.BindingSource(Me._components)
+        Me.DataSet1 = New Global.App.Forms.CarfuelDataSet1()
+        Me.Sheet1_SAETableAdapter = New Global.FuelLog.Data.FuelLogTableAdapter()
+        Me.TableAdapterManager = New Global.FuelLog.Data.LogTableAdapterManager()
+        Me.Sheet1_TableBindingNavigator = New System.Windows.Forms.BindingNavigator(CType(Me._components, System.ComponentModel.IContainer))
+        Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
+        Me.Sheet1_TableBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
+        Me.RadPageViewPage2 = New Telerik.WinControls.UI.RadPageViewPage()
+        Me.RadGridView2 = New Telerik.WinControls.UI.RadGridView()
+        Me.Sheet2_METBindingSource = New System.Windows.Forms.BindingSource(Me._components)
+        Me.DataSet2 = New Global.App.Forms.CarfuelDataSet1()
+        Me.Sheet2_METTableAdapter = New Global.FuelLog.Data.FuelLogTableAdapter()
+        Me.TableAdapterManager1 = New Global.FuelLog.Data.LogTableAdapterManager()
+        Me.BindingNavigator2 = New System.Windows.Forms.BindingNavigator(CType(Me._components, System.ComponentModel.IContainer))
+        Me.ToolStripButton21 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton22 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator17 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripTextBox1 = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
+        Me.ToolStripSeparator19 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButton23 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton24 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator20 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton11 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton45 = New System.Windows.Forms.ToolStripButton()
+        Me.RadPageView1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'RadPageView1
+        '
+        Me.RadPageView1.Controls.Add(Me.RadPageViewPage1)
+        Me.RadPageView1.Controls.Add(Me.RadPageViewPage2)
+        Me.RadPageView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RadPageView1.Name = "RadPageView1"
+        '
+        'RadPageViewPage1
+        '
+        Me.RadPageViewPage1.Controls.Add(Me.RadGridView1)
+        Me.RadPageViewPage1.Controls.Add(Me.Sheet1_TableBindingNavigator)
+        Me.RadPageViewPage1.Name = "RadPageViewPage1"
+        Me.RadPageViewPage1.Text = "SAE"
+        '
+        'RadGridView1
+        '
+        Me.RadGridView1.DataSource = Me.Sheet1_SAEBindingSource
+        Me.RadGridView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RadGridView1.Name = "RadGridView1"
+        '
+        'Sheet1_SAEBindingSource
+        '
+        Me.Sheet1_SAEBindingSource.DataMember = "CarFuel_tot"
+        Me.Sheet1_SAEBindingSource.DataSource = Me.DataSet1
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.CarFuel_totTableAdapter = Me.Sheet1_SAETableAdapter
+        '
+        'Sheet1_TableBindingNavigator
+        '
+        Me.Sheet1_TableBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.Sheet1_TableBindingNavigator.BindingSource = Me.Sheet1_SAEBindingSource
+        Me.Sheet1_TableBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.Sheet1_TableBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.Sheet1_TableBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.Sheet1_TableBindingNavigatorSaveItem})
+        Me.Sheet1_TableBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.Sheet1_TableBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.Sheet1_TableBindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.Sheet1_TableBindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.Sheet1_TableBindingNavigator.Name = "Sheet1_TableBindingNavigator"
+        Me.Sheet1_TableBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.BindingNavigatorMoveFirstItem.Text = "Move first"
+        Me.BindingNavigatorMovePreviousItem.Text = "Move previous"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorMoveNextItem.Text = "Move next"
+        Me.BindingNavigatorMoveLastItem.Text = "Move last"
+        Me.BindingNavigatorAddNewItem.Text = "Add new"
+        Me.BindingNavigatorDeleteItem.Text = "Delete"
+        Me.Sheet1_TableBindingNavigatorSaveItem.Text = "Save Data"
+        '
+        'RadPageViewPage2
+        '
+        Me.RadPageViewPage2.Controls.Add(Me.RadGridView2)
+        Me.RadPageViewPage2.Controls.Add(Me.BindingNavigator2)
+        Me.RadPageViewPage2.Name = "RadPageViewPage2"
+        Me.RadPageViewPage2.Text = "MET"
+        '
+        'RadGridView2
+        '
+        Me.RadGridView2.DataSource = Me.Sheet2_METBindingSource
+        Me.RadGridView2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RadGridView2.Name = "RadGridView2"
+        '
+        'Sheet2_METBindingSource
+        '
+        Me.Sheet2_METBindingSource.DataMember = "CarFuel_tot"
+        Me.Sheet2_METBindingSource.DataSource = Me.DataSet2
+        '
+        'TableAdapterManager1
+        '
+        Me.TableAdapterManager1.CarFuel_totTableAdapter = Me.Sheet2_METTableAdapter
+        '
+        'BindingNavigator2
+        '
+        Me.BindingNavigator2.AddNewItem = Me.ToolStripButton9
+        Me.BindingNavigator2.BindingSource = Me.Sheet2_METBindingSource
+        Me.BindingNavigator2.CountItem = Me.ToolStripLabel1
+        Me.BindingNavigator2.DeleteItem = Me.ToolStripButton11
+        Me.BindingNavigator2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton21, Me.ToolStripButton22, Me.ToolStripSeparator17, Me.ToolStripTextBox1, Me.ToolStripLabel1, Me.ToolStripSeparator19, Me.ToolStripButton23, Me.ToolStripButton24, Me.ToolStripSeparator20, Me.ToolStripButton9, Me.ToolStripButton11, Me.ToolStripButton45})
+        Me.BindingNavigator2.MoveFirstItem = Me.ToolStripButton21
+        Me.BindingNavigator2.MoveLastItem = Me.ToolStripButton24
+        Me.BindingNavigator2.MoveNextItem = Me.ToolStripButton23
+        Me.BindingNavigator2.MovePreviousItem = Me.ToolStripButton22
+        Me.BindingNavigator2.Name = "BindingNavigator2"
+        Me.BindingNavigator2.PositionItem = Me.ToolStripTextBox1
+        Me.ToolStripButton21.Text = "Move first"
+        Me.ToolStripButton22.Text = "Move previous"
+        Me.ToolStripTextBox1.AutoSize = False
+        Me.ToolStripTextBox1.Size = New System.Drawing.Size(50, 23)
+        Me.ToolStripTextBox1.Text = "0"
+        Me.ToolStripLabel1.Text = "of {0}"
+        Me.ToolStripButton23.Text = "Move next"
+        Me.ToolStripButton24.Text = "Move last"
+        Me.ToolStripButton9.Text = "Add new"
+        Me.ToolStripButton11.Text = "Delete"
+        Me.ToolStripButton45.Text = "Save Data"
+        '
+        'ControlForm
+        '
+        Me.ClientSize = New System.Drawing.Size(900, 500)
+        Me.Controls.Add(Me.RadPageView1)
+        Me.Name = "ControlForm"
+        Me.Text = "Car Fuel Log"
+        Me.RadPageView1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents MenuBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
