@@ -43,4 +43,64 @@ Public Class ControlFormTests
         End Using
         Assert.Equal("Kia Rio", Scalar("SELECT brand_model FROM CarFuel_tot WHERE id = 4"))
     End Sub
+
+    <Fact>
+    Public Sub ThemeItemsApplyTheThemeTheyName()
+        Using form As New ControlForm()
+            For Each item As ToolStripMenuItem In form.ToolStripMenuItem1.DropDownItems
+                item.PerformClick()
+                Assert.Equal(item.Text.Replace(" ", ""), Telerik.WinControls.ThemeResolutionService.ApplicationThemeName)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RestoreBringsBackTheBackedUpRecords()
+        Using form As New ControlForm()
+            form.Show()
+            form.BackupDataToolStripMenuItem.PerformClick()
+            form.BindingNavigatorDeleteItem.PerformClick()
+            form.Sheet1_TableBindingNavigatorSaveItem.PerformClick()
+            Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM CarFuel_tot"))
+
+            form.RestoreDataToolStripMenuItem.PerformClick()
+            Assert.Equal({1D, 2D, 3D}, Ids(form.RadGridView1))
+            Assert.Equal({1D, 2D, 3D}, Ids(form.RadGridView2))
+        End Using
+        Assert.Equal(3L, Scalar("SELECT COUNT(*) FROM CarFuel_tot"))
+    End Sub
+
+    <Fact>
+    Public Sub PackKeepsEveryRecord()
+        Using form As New ControlForm()
+            form.Show()
+            form.PackDatabasesToolStripMenuItem.PerformClick()
+            Assert.Equal({1D, 2D, 3D}, Ids(form.RadGridView1))
+        End Using
+        Assert.Equal(3L, Scalar("SELECT COUNT(*) FROM CarFuel_tot"))
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTitleVersionAndDescription()
+        Dim shown As String = Nothing
+        Dim readAndClose As EventHandler =
+            Sub()
+                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) TypeOf open IsNot ControlForm)
+                If dialog IsNot Nothing Then
+                    ' Mono's message box keeps its text in this field.
+                    shown = dialog.Text & "|" & CStr(dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog))
+                    dialog.Close()
+                End If
+            End Sub
+        AddHandler Application.Idle, readAndClose
+        Try
+            Using form As New ControlForm()
+                form.Show()
+                form.AboutToolStripMenuItem1.PerformClick()
+            End Using
+        Finally
+            RemoveHandler Application.Idle, readAndClose
+        End Try
+        Assert.Equal("About Car Fuel Log|Car Fuel Log 1.0.0.0" & vbCrLf & "Keeps a log of a car's fill-ups.", shown)
+    End Sub
 End Class

@@ -28,6 +28,31 @@ Partial Class ControlForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BreezeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DesertToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Office2007BlueMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Office2007SilverMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Office2007BlackMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Office2010BlueMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Office2010SilverMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Office2010BlackMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Windows7MenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BackupAndRestoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BackupDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RestoreDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PackDatabasesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BreezeTheme1 = New Telerik.WinControls.Themes.BreezeTheme()
+        Me.DesertTheme1 = New Telerik.WinControls.Themes.DesertTheme()
+        Me.Office2007BlackTheme1 = New Telerik.WinControls.Themes.Office2007BlackTheme()
+        Me.Office2007SilverTheme1 = New Telerik.WinControls.Themes.Office2007SilverTheme()
+        Me.Office2010BlackTheme1 = New Telerik.WinControls.Themes.Office2010BlackTheme()
+        Me.Office2010BlueTheme1 = New Telerik.WinControls.Themes.Office2010BlueTheme()
+        Me.Office2010SilverTheme1 = New Telerik.WinControls.Themes.Office2010SilverTheme()
+        Me.Windows7Theme1 = New Telerik.WinControls.Themes.Windows7Theme()
         Me.RadPageView1 = New Telerik.WinControls.UI.RadPageView()
         Me.RadPageViewPage1 = New Telerik.WinControls.UI.RadPageViewPage()
         Me.RadGridView1 = New Telerik.WinControls.UI.RadGridView()
@@ -67,8 +92,42 @@ Partial Class ControlForm
         Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton11 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton45 = New System.Windows.Forms.ToolStripButton()
+        Me.MenuStrip1.SuspendLayout()
         Me.RadPageView1.SuspendLayout()
         Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.BackupAndRestoreToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.MenuStrip1.Name = "MenuStrip1"
+        '
+        'ToolStripMenuItem1
+        '
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BreezeToolStripMenuItem, Me.DesertToolStripMenuItem, Me.Office2007BlueMenuItem, Me.Office2007SilverMenuItem, Me.Office2007BlackMenuItem, Me.Office2010BlueMenuItem, Me.Office2010SilverMenuItem, Me.Office2010BlackMenuItem, Me.Windows7MenuItem})
+        Me.ToolStripMenuItem1.Text = "Themes"
+        Me.BreezeToolStripMenuItem.Text = "Breeze"
+        Me.DesertToolStripMenuItem.Text = "Desert"
+        Me.Office2007BlueMenuItem.Text = "Office 2007 Blue"
+        Me.Office2007SilverMenuItem.Text = "Office 2007 Silver"
+        Me.Office2007BlackMenuItem.Text = "Office 2007 Black"
+        Me.Office2010BlueMenuItem.Text = "Office 2010 Blue"
+        Me.Office2010SilverMenuItem.Text = "Office 2010 Silver"
+        Me.Office2010BlackMenuItem.Text = "Office 2010 Black"
+        Me.Windows7MenuItem.Text = "Windows 7"
+        '
+        'BackupAndRestoreToolStripMenuItem
+        '
+        Me.BackupAndRestoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackupDataToolStripMenuItem, Me.RestoreDataToolStripMenuItem, Me.PackDatabasesToolStripMenuItem})
+        Me.BackupAndRestoreToolStripMenuItem.Text = "Backup and Restore"
+        Me.BackupDataToolStripMenuItem.Text = "Backup Data"
+        Me.RestoreDataToolStripMenuItem.Text = "Restore Data"
+        Me.PackDatabasesToolStripMenuItem.Text = "Pack Databases"
+        '
+        'AboutToolStripMenuItem
+        '
+        Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem1})
+        Me.AboutToolStripMenuItem.Text = "Help"
+        Me.AboutToolStripMenuItem1.Text = "About"
         '
         'RadPageView1
         '
@@ -175,8 +234,12 @@ Partial Class ControlForm
         '
         Me.ClientSize = New System.Drawing.Size(900, 500)
         Me.Controls.Add(Me.RadPageView1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "ControlForm"
         Me.Text = "Car Fuel Log"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
         Me.RadPageView1.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
