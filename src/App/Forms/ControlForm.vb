@@ -58,10 +58,10 @@ Namespace App.Forms
             Telerik.WinControls.ThemeResolutionService.ApplicationThemeName = Me.Windows7Theme1.ThemeName
         End Sub
 
-        ''' <summary>The database file that the adapters' connection string names.</summary>
+        ''' <summary>The database file that the adapters' connection names.</summary>
         Private ReadOnly Property DatabaseFile As String
             Get
-                Return New VistaDB.Provider.VistaDBConnection(My.Settings.CarFuelConnectionString).DataSource
+                Return Me.Sheet1_SAETableAdapter.Connection.DataSource
             End Get
         End Property
 
@@ -75,7 +75,7 @@ Namespace App.Forms
         End Sub
 
         Private Sub PackDatabasesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PackDatabasesToolStripMenuItem.Click
-            Call New VistaDB.Provider.VistaDBConnection(My.Settings.CarFuelConnectionString).PackDatabase()
+            Me.Sheet1_SAETableAdapter.Connection.PackDatabase()
             FillPages()
         End Sub
 
