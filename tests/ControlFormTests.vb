@@ -11,13 +11,16 @@ Public Class ControlFormTests
     End Function
 
     <Fact>
-    Public Sub TheProgramStartsWithControlFormShowingTheLog()
+    Public Sub TheProgramStartsWithControlFormShowingTheLogAndReleasesItOnClose()
         Dim shown As Decimal() = Nothing
+        Dim form As ControlForm = Nothing
+        Dim componentsDisposed = False
         Dim closeFirstWindow As EventHandler =
             Sub()
                 If shown Is Nothing AndAlso Application.OpenForms.Count > 0 Then
-                    Dim form = CType(Application.OpenForms(0), ControlForm)
+                    form = CType(Application.OpenForms(0), ControlForm)
                     shown = Ids(form.RadGridView1)
+                    AddHandler form.Sheet1_SAEBindingSource.Disposed, Sub() componentsDisposed = True
                     form.Close()
                 End If
             End Sub
@@ -28,6 +31,8 @@ Public Class ControlFormTests
             RemoveHandler Application.Idle, closeFirstWindow
         End Try
         Assert.Equal({1D, 2D, 3D}, shown)
+        Assert.True(form.IsDisposed)
+        Assert.True(componentsDisposed)
     End Sub
 
     <Fact>
