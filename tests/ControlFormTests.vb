@@ -52,7 +52,7 @@ Public Class ControlFormTests
     <Fact>
     Public Sub ThemeItemsApplyTheThemeTheyName()
         Using form As New ControlForm()
-            For Each item As ToolStripMenuItem In form.ToolStripMenuItem1.DropDownItems
+            For Each item As ToolStripMenuItem In form.ThemesToolStripMenuItem.DropDownItems
                 item.PerformClick()
                 Assert.Equal(item.Text.Replace(" ", ""), Telerik.WinControls.ThemeResolutionService.ApplicationThemeName)
             Next
@@ -101,7 +101,7 @@ Public Class ControlFormTests
         Try
             Using form As New ControlForm()
                 form.Show()
-                form.AboutToolStripMenuItem1.PerformClick()
+                form.AboutToolStripMenuItem.PerformClick()
             End Using
         Finally
             RemoveHandler Application.Idle, readAndClose

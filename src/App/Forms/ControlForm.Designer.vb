@@ -29,7 +29,7 @@ Partial Class ControlForm
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ThemesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BreezeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DesertToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Office2007BlueMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -43,8 +43,8 @@ Partial Class ControlForm
         Me.BackupDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RestoreDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PackDatabasesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.BreezeTheme1 = New Telerik.WinControls.Themes.BreezeTheme()
         Me.DesertTheme1 = New Telerik.WinControls.Themes.DesertTheme()
         Me.Office2007BlackTheme1 = New Telerik.WinControls.Themes.Office2007BlackTheme()
@@ -80,31 +80,31 @@ Partial Class ControlForm
         Me.Sheet2_METTableAdapter = New Global.FuelLog.Data.FuelLogTableAdapter()
         Me.TableAdapterManager1 = New Global.FuelLog.Data.LogTableAdapterManager()
         Me.BindingNavigator2 = New System.Windows.Forms.BindingNavigator(CType(Me._components, System.ComponentModel.IContainer))
-        Me.ToolStripButton21 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton22 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripSeparator17 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripTextBox1 = New System.Windows.Forms.ToolStripTextBox()
-        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
-        Me.ToolStripSeparator19 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripButton23 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton24 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripSeparator20 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton11 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton45 = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigator2MoveFirstItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigator2MovePreviousItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigator2Separator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigator2PositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigator2CountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.BindingNavigator2Separator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigator2MoveNextItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigator2MoveLastItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigator2Separator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigator2AddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigator2DeleteItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigator2SaveItem = New System.Windows.Forms.ToolStripButton()
         Me.MenuStrip1.SuspendLayout()
         Me.RadPageView1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.BackupAndRestoreToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ThemesToolStripMenuItem, Me.BackupAndRestoreToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Name = "MenuStrip1"
         '
-        'ToolStripMenuItem1
+        'ThemesToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BreezeToolStripMenuItem, Me.DesertToolStripMenuItem, Me.Office2007BlueMenuItem, Me.Office2007SilverMenuItem, Me.Office2007BlackMenuItem, Me.Office2010BlueMenuItem, Me.Office2010SilverMenuItem, Me.Office2010BlackMenuItem, Me.Windows7MenuItem})
-        Me.ToolStripMenuItem1.Text = "Themes"
+        Me.ThemesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BreezeToolStripMenuItem, Me.DesertToolStripMenuItem, Me.Office2007BlueMenuItem, Me.Office2007SilverMenuItem, Me.Office2007BlackMenuItem, Me.Office2010BlueMenuItem, Me.Office2010SilverMenuItem, Me.Office2010BlackMenuItem, Me.Windows7MenuItem})
+        Me.ThemesToolStripMenuItem.Text = "Themes"
         Me.BreezeToolStripMenuItem.Text = "Breeze"
         Me.DesertToolStripMenuItem.Text = "Desert"
         Me.Office2007BlueMenuItem.Text = "Office 2007 Blue"
@@ -123,11 +123,11 @@ Partial Class ControlForm
         Me.RestoreDataToolStripMenuItem.Text = "Restore Data"
         Me.PackDatabasesToolStripMenuItem.Text = "Pack Databases"
         '
-        'AboutToolStripMenuItem
+        'HelpToolStripMenuItem
         '
-        Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem1})
-        Me.AboutToolStripMenuItem.Text = "Help"
-        Me.AboutToolStripMenuItem1.Text = "About"
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem.Text = "Help"
+        Me.AboutToolStripMenuItem.Text = "About"
         '
         'RadPageView1
         '
@@ -207,28 +207,28 @@ Partial Class ControlForm
         '
         'BindingNavigator2
         '
-        Me.BindingNavigator2.AddNewItem = Me.ToolStripButton9
+        Me.BindingNavigator2.AddNewItem = Me.BindingNavigator2AddNewItem
         Me.BindingNavigator2.BindingSource = Me.Sheet2_METBindingSource
-        Me.BindingNavigator2.CountItem = Me.ToolStripLabel1
-        Me.BindingNavigator2.DeleteItem = Me.ToolStripButton11
-        Me.BindingNavigator2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton21, Me.ToolStripButton22, Me.ToolStripSeparator17, Me.ToolStripTextBox1, Me.ToolStripLabel1, Me.ToolStripSeparator19, Me.ToolStripButton23, Me.ToolStripButton24, Me.ToolStripSeparator20, Me.ToolStripButton9, Me.ToolStripButton11, Me.ToolStripButton45})
-        Me.BindingNavigator2.MoveFirstItem = Me.ToolStripButton21
-        Me.BindingNavigator2.MoveLastItem = Me.ToolStripButton24
-        Me.BindingNavigator2.MoveNextItem = Me.ToolStripButton23
-        Me.BindingNavigator2.MovePreviousItem = Me.ToolStripButton22
+        Me.BindingNavigator2.CountItem = Me.BindingNavigator2CountItem
+        Me.BindingNavigator2.DeleteItem = Me.BindingNavigator2DeleteItem
+        Me.BindingNavigator2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigator2MoveFirstItem, Me.BindingNavigator2MovePreviousItem, Me.BindingNavigator2Separator, Me.BindingNavigator2PositionItem, Me.BindingNavigator2CountItem, Me.BindingNavigator2Separator1, Me.BindingNavigator2MoveNextItem, Me.BindingNavigator2MoveLastItem, Me.BindingNavigator2Separator2, Me.BindingNavigator2AddNewItem, Me.BindingNavigator2DeleteItem, Me.BindingNavigator2SaveItem})
+        Me.BindingNavigator2.MoveFirstItem = Me.BindingNavigator2MoveFirstItem
+        Me.BindingNavigator2.MoveLastItem = Me.BindingNavigator2MoveLastItem
+        Me.BindingNavigator2.MoveNextItem = Me.BindingNavigator2MoveNextItem
+        Me.BindingNavigator2.MovePreviousItem = Me.BindingNavigator2MovePreviousItem
         Me.BindingNavigator2.Name = "BindingNavigator2"
-        Me.BindingNavigator2.PositionItem = Me.ToolStripTextBox1
-        Me.ToolStripButton21.Text = "Move first"
-        Me.ToolStripButton22.Text = "Move previous"
-        Me.ToolStripTextBox1.AutoSize = False
-        Me.ToolStripTextBox1.Size = New System.Drawing.Size(50, 23)
-        Me.ToolStripTextBox1.Text = "0"
-        Me.ToolStripLabel1.Text = "of {0}"
-        Me.ToolStripButton23.Text = "Move next"
-        Me.ToolStripButton24.Text = "Move last"
-        Me.ToolStripButton9.Text = "Add new"
-        Me.ToolStripButton11.Text = "Delete"
-        Me.ToolStripButton45.Text = "Save Data"
+        Me.BindingNavigator2.PositionItem = Me.BindingNavigator2PositionItem
+        Me.BindingNavigator2MoveFirstItem.Text = "Move first"
+        Me.BindingNavigator2MovePreviousItem.Text = "Move previous"
+        Me.BindingNavigator2PositionItem.AutoSize = False
+        Me.BindingNavigator2PositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigator2PositionItem.Text = "0"
+        Me.BindingNavigator2CountItem.Text = "of {0}"
+        Me.BindingNavigator2MoveNextItem.Text = "Move next"
+        Me.BindingNavigator2MoveLastItem.Text = "Move last"
+        Me.BindingNavigator2AddNewItem.Text = "Add new"
+        Me.BindingNavigator2DeleteItem.Text = "Delete"
+        Me.BindingNavigator2SaveItem.Text = "Save Data"
         '
         'ControlForm
         '
@@ -246,7 +246,7 @@ Partial Class ControlForm
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents MenuBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DataSet1 As Global.App.Forms.CarfuelDataSet1
     Friend WithEvents Sheet1_TableBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Sheet1_TableBindingNavigator As System.Windows.Forms.BindingNavigator
@@ -304,7 +304,7 @@ Partial Class ControlForm
     Friend WithEvents Sheet2_METTableAdapter As Global.FuelLog.Data.FuelLogTableAdapter
     Friend WithEvents TableAdapterManager1 As Global.FuelLog.Data.LogTableAdapterManager
     Friend WithEvents HelpDocumentationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WebSiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RadPageView1 As Telerik.WinControls.UI.RadPageView
     Friend WithEvents RadPageViewPage1 As Telerik.WinControls.UI.RadPageViewPage
@@ -382,17 +382,17 @@ Partial Class ControlForm
     Friend WithEvents ToolStripSeparator52 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripButton44 As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigator2 As System.Windows.Forms.BindingNavigator
-    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
-    Friend WithEvents ToolStripButton11 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton21 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton22 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton23 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton24 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigator2AddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigator2CountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigator2DeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigator2MoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigator2MovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigator2Separator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigator2PositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigator2Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigator2MoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigator2MoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigator2Separator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator29 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripButton25 As System.Windows.Forms.ToolStripButton
@@ -414,11 +414,11 @@ Partial Class ControlForm
     Friend WithEvents ToolStripButton30 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator38 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripButton31 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton45 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigator2SaveItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator53 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripButton46 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator54 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThemesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BreezeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DesertToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Office2007BlueMenuItem As System.Windows.Forms.ToolStripMenuItem

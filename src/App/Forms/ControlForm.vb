@@ -16,7 +16,7 @@ Namespace App.Forms
             Me.TableAdapterManager.UpdateAll(Me.DataSet1)
         End Sub
 
-        Private Sub ToolStripButton45_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton45.Click
+        Private Sub BindingNavigator2SaveItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BindingNavigator2SaveItem.Click
             Me.Validate()
             Me.Sheet2_METBindingSource.EndEdit()
             Me.TableAdapterManager1.UpdateAll(Me.DataSet2)
@@ -79,7 +79,7 @@ Namespace App.Forms
             FillPages()
         End Sub
 
-        Private Sub AboutToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem1.Click
+        Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem.Click
             With My.Application.Info
                 MessageBox.Show(.Title & " " & .Version.ToString() & vbCrLf & .Description, "About " & .Title)
             End With
