@@ -65,7 +65,7 @@ Public Class FuelLogTableAdapter
             Dim i As Integer = 0
             Do While (i < Me.CommandCollection.Length)
                 If (Not (Me.CommandCollection(i)) Is Nothing) Then
-                    CType(Me.CommandCollection(i),Global.VistaDB.Provider.VistaDBCommand).Connection = value
+                    Me.CommandCollection(i).Connection = value
                 End If
                 i = (i + 1)
             Loop
@@ -232,8 +232,7 @@ Public Class FuelLogTableAdapter
         If (Me.ClearBeforeFill = true) Then
             dataTable.Clear
         End If
-        Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-        Return returnValue
+        Return Me.Adapter.Fill(dataTable)
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -257,13 +256,12 @@ Public Class FuelLogTableAdapter
         If (filterValue Is Nothing) Then
             Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
         Else
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(filterValue,String)
+            Me.Adapter.SelectCommand.Parameters(0).Value = filterValue
         End If
         If (Me.ClearBeforeFill = true) Then
             dataTable.Clear
         End If
-        Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-        Return returnValue
+        Return Me.Adapter.Fill(dataTable)
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -275,7 +273,7 @@ Public Class FuelLogTableAdapter
         If (filterValue Is Nothing) Then
             Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
         Else
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(filterValue,String)
+            Me.Adapter.SelectCommand.Parameters(0).Value = filterValue
         End If
         Dim dataTable As Global.App.Forms.CarfuelDataSet1.CarFuel_totDataTable = New Global.App.Forms.CarfuelDataSet1.CarFuel_totDataTable()
         Me.Adapter.Fill(dataTable)
@@ -293,14 +291,14 @@ Public Class FuelLogTableAdapter
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
     Public Overridable Overloads Function Update(ByVal dataSet As Global.App.Forms.CarfuelDataSet1) As Integer
-        Return CType(Me.Update(dataSet.CarFuel_tot),Integer)
+        Return Me.Update(dataSet.CarFuel_tot)
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
     Public Overridable Overloads Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
-        Return CType(Me.Update(New Global.System.Data.DataRow() {dataRow}),Integer)
+        Return Me.Update(New Global.System.Data.DataRow() {dataRow})
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
